@@ -36,6 +36,7 @@ Module DataHandle
 
 
         If LabelFamily = "Type2" Then
+            Dim Custom1, Custom2, Custom3, Custom4, Custom5, Custom6 As String
             For Each dr As DataGridViewRow In LabelGenerator.DataGridView1.Rows 'Datagridview to DataTable
                 If dr.Cells(0).Value = False Then
                     Continue For

@@ -57,11 +57,11 @@ Public Class LabelGenerator
     End Sub
     Private Sub ClearGrid()
         ' Clearing the data source first drops the bound columns. Only col0 and, when stickers is
-        ' False, Col1 are left, and the loop removes them by name.
+        ' False, col1 are left, and the loop removes them by name.
         DataGridView1.DataSource = Nothing
         If DataGridView1.Columns.Count > 0 Then
             For i = 0 To DataGridView1.Columns.Count - 1
-                DataGridView1.Columns.Remove("Col" & i)
+                DataGridView1.Columns.Remove("col" & i)
             Next
         End If
     End Sub
@@ -107,7 +107,7 @@ Public Class LabelGenerator
         chk.Name = "col0"
     End Sub
     Private Sub AddManualStickers()
-        DataGridView1.Columns.Add("Col1", "Stickers")
+        DataGridView1.Columns.Add("col1", "Stickers")
     End Sub
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         If DataGridView1.RowCount = 0 Then Exit Sub
@@ -120,7 +120,7 @@ Public Class LabelGenerator
     Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
         MsgBox("Enter Only Numeric Values", MsgBoxStyle.Information, "")
     End Sub
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.DataBindingComplete
         ' This runs for every row, not only the added ones. Any rows unticked earlier are ticked
         ' again, and every sticker count is reset to manualval.
         For j As Integer = 0 To DataGridView1.Rows.Count - 1

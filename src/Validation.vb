@@ -144,7 +144,7 @@ Public Class Validation
                 TallyCmpName = GetValFromTally("Select @@CmpMailName From Company")
                 SerialNo = GetValFromTally("Select $$SerialNumber From Company")
                 ProgressBar1.Value = ProgressBar1.Value + 25
-                IIf(SerialNo = 0, SerialNo = "Educational Version", Nothing)
+                If SerialNo = 0 Then SerialNo = "Educational Version"
                 RTB1 = RTB1 & "  Licence: " & SerialNo & vbCrLf
                 RTB1 = RTB1 & "  Company Selected: " & TallyCmpName & vbCrLf
                 Crt2 = "Yes"

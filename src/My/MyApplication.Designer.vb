@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Barcoder.LoginForm
+            Me.MainForm = Global.Barcoder.Main
         End Sub
     End Class
 End Namespace

@@ -1,0 +1,5 @@
+''' <summary>
+''' Shows the sheet of labels that CrystalReportData hands to CrystalReportViewer1.
+''' </summary>
+Public Class PrintForm
+End Class
