@@ -282,7 +282,7 @@ Public Class LabelGenerator
             dt = New DataTable
             da.Fill(dt)
             DataGridView1.DataSource = dt
-            DataGridView2.DataSource = dt
+            DataGridView2.DataSource = dt.Clone()
             Trigger()
 
         Catch ex As Exception
@@ -306,8 +306,8 @@ Public Class LabelGenerator
         End If
         ' The first two sheet rows are dropped from the list, so they are never offered for
         ' printing.
-        DataGridView1.Rows.RemoveAt(0)
-        DataGridView1.Rows.RemoveAt(0)
+        CType(DataGridView1.DataSource, DataTable).Rows.RemoveAt(0)
+        CType(DataGridView1.DataSource, DataTable).Rows.RemoveAt(0)
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click

@@ -51,8 +51,8 @@ Public Class SelectItems
             SetColSettings(DataGridView1)
             ' Drops the first two data rows under the sheet header. This needs at least two rows
             ' to be present.
-            DataGridView1.Rows.RemoveAt(0)
-            DataGridView1.Rows.RemoveAt(0)
+            dbDataSet.Rows.RemoveAt(0)
+            dbDataSet.Rows.RemoveAt(0)
         End If
     End Sub
 
