@@ -88,10 +88,11 @@ Module SubMods
     Private Function TallyTable(ByVal query As String) As DataTable
         Dim cn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
+        Dim da As New OleDb.OleDbDataAdapter
         Dim dt As New DataTable
         cn.Open("TallyODBC_" & portno)
         rs.Open(query, cn)
-        Call New OleDb.OleDbDataAdapter().Fill(dt, rs)
+        da.Fill(dt, rs)
         rs.Close()
         cn.Close()
         Return dt
