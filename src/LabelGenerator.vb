@@ -122,7 +122,8 @@ Public Class LabelGenerator
     End Sub
     Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.DataBindingComplete
         ' This runs for every row, not only the added ones. Any rows unticked earlier are ticked
-        ' again, and every sticker count is reset to manualval.
+        ' again, and every sticker count is reset to manualval. Only CellMouseClick flips a tick.
+        DataGridView1.Columns(0).ReadOnly = True
         For j As Integer = 0 To DataGridView1.Rows.Count - 1
             DataGridView1.Rows(j).Cells(0).Value = True
         Next

@@ -138,7 +138,10 @@ Public Class SelectItems
                     ' Copies grid columns 1 to 13 into col1 to col13 by position. The order
                     ' depends on the SELECT in AddFilterData, so changing either side breaks the
                     ' mapping.
-                    LabelGenerator.DataGridView1.Rows.Add(New Object() {True, DataGridView1.Item(1, i).Value, DataGridView1.Item(2, i).Value, DataGridView1.Item(3, i).Value, DataGridView1.Item(4, i).Value, DataGridView1.Item(5, i).Value, DataGridView1.Item(6, i).Value, DataGridView1.Item(7, i).Value, DataGridView1.Item(8, i).Value, DataGridView1.Item(9, i).Value, DataGridView1.Item(10, i).Value, DataGridView1.Item(11, i).Value, DataGridView1.Item(12, i).Value, DataGridView1.Item(13, i).Value})
+                    ' The row holds its values before it is added, so that RowsAdded sees them.
+                    Dim row As New DataGridViewRow
+                    row.CreateCells(LabelGenerator.DataGridView1, New Object() {True, DataGridView1.Item(1, i).Value, DataGridView1.Item(2, i).Value, DataGridView1.Item(3, i).Value, DataGridView1.Item(4, i).Value, DataGridView1.Item(5, i).Value, DataGridView1.Item(6, i).Value, DataGridView1.Item(7, i).Value, DataGridView1.Item(8, i).Value, DataGridView1.Item(9, i).Value, DataGridView1.Item(10, i).Value, DataGridView1.Item(11, i).Value, DataGridView1.Item(12, i).Value, DataGridView1.Item(13, i).Value})
+                    LabelGenerator.DataGridView1.Rows.Add(row)
                 End If
             Next
             LabelGenerator.btnToggle.Visible = True

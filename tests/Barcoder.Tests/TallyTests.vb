@@ -78,18 +78,35 @@ Public Class TallyTests
     End Sub
 
     <Fact>
-    Public Sub SelectAllTogglesEveryTick()
+    Public Sub SelectAllTogglesEveryTickAndAClickFlipsOne()
         Dim generator = Shown(Forms.LabelGenerator)
         generator.btnToggle.PerformClick()
         Assert.All(Column(generator.DataGridView1, 0), Sub(tick) Assert.Equal("False", tick))
         Assert.Equal("Select All", generator.btnToggle.Text)
         generator.btnToggle.PerformClick()
         Assert.All(Column(generator.DataGridView1, 0), Sub(tick) Assert.Equal("True", tick))
+        generator.btnToggle.PerformClick()
+        Click(generator.DataGridView1, 0, 1)
+        Assert.Equal({"False", "True", "False", "False", "False"}, Column(generator.DataGridView1, 0))
+        Click(generator.DataGridView1, 0, 1)
+        Assert.All(Column(generator.DataGridView1, 0), Sub(tick) Assert.Equal("False", tick))
+    End Sub
+
+    ''' <summary>
+    ''' A user's left click on the cell, through the grid's own mouse handling.
+    ''' </summary>
+    Private Shared Sub Click(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(col, row, False)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        For Each handler In {"OnMouseDown", "OnMouseUp", "OnClick", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
+        Next
+        Application.DoEvents()
     End Sub
 
     <Fact>
     Public Sub AddItemsManuallySearchesAndCopiesTheTickedItems()
-        stickers = True
+        manualval = 2
         Dim generator = Shown(Forms.LabelGenerator)
         generator.radiobtnAddManual.PerformClick()
         Dim picker = Shown(Forms.SelectItems)
@@ -98,10 +115,15 @@ Public Class TallyTests
         picker.TextBox1.Text = "PLIERS"
         Assert.Equal(2, picker.DataGridView1.CurrentRow.Index)
         picker.DataGridView1.Item(0, 2).Value = True
-        picker.DataGridView1.Item(0, 3).Value = True
+        picker.DataGridView1.Item(0, 4).Value = True
         picker.Button1.PerformClick()
-        Assert.Equal({"Combination Pliers", "Brass Hinge"}, Column(generator.DataGridView1, 3))
-        Assert.Equal({"4", "20"}, Column(generator.DataGridView1, 1))
+        Assert.Equal({"Combination Pliers", "Wood Screw 25 mm"}, Column(generator.DataGridView1, 3))
+        Assert.Equal({"2", "2"}, Column(generator.DataGridView1, 1))
+        Assert.Equal({"Nos", ""}, Column(generator.DataGridView1, 5))
+        Assert.Equal({"True", "True"}, Column(generator.DataGridView1, 0))
+        Click(generator.DataGridView1, 0, 0)
+        Assert.Equal({"False", "True"}, Column(generator.DataGridView1, 0))
+        Click(generator.DataGridView1, 0, 0)
         Assert.Equal({"True", "True"}, Column(generator.DataGridView1, 0))
         Assert.True(generator.Enabled)
     End Sub
