@@ -80,9 +80,9 @@ Public Class LabelGenerator
             If radiobtnAllItems.Checked = True Then
                 extracondi = "From StockItem"
             ElseIf radiobtnAddGroup.Checked = True Then
-                extracondi = "From StockItem where $Parent = " & cmbGroup.Text
+                extracondi = "From StockItem where $Parent = '" & Replace(cmbGroup.Text, "'", "''") & "'"
             ElseIf radiobtnAddCategory.Checked = True Then
-                extracondi = "From StockItem where $Category = " & cmbCategory.Text
+                extracondi = "From StockItem where $Category = '" & Replace(cmbCategory.Text, "'", "''") & "'"
             End If
             strSQL = "Select" & IIf(stickers = True, " $StkClBalance,", " ") & barcode & "," & itemname & "," & rate & "," & units & ",$MfdByOnLabel,$Description" & "," & Custom1 & "," & Custom2 & "," & Custom3 & "," & Custom4 & "," & Custom5 & "," & Custom6 & " " & extracondi
             TallyCn.Open("TallyODBC_" & portno)
@@ -97,6 +97,9 @@ Public Class LabelGenerator
             TallyCn.Close()
             SetColSettings(DataGridView1)
         Catch ex As Exception
+            ' A query or fill that fails leaves the connection open, and the next load could not
+            ' open it again.
+            If TallyCn.State = ObjectStateEnum.adStateOpen Then TallyCn.Close()
         End Try
     End Sub
 

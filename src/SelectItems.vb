@@ -49,10 +49,9 @@ Public Class SelectItems
 
         If DataGridView1.ColumnCount > 2 Then
             SetColSettings(DataGridView1)
-            ' Drops the first two data rows under the sheet header. This needs at least two rows
-            ' to be present.
-            dbDataSet.Rows.RemoveAt(0)
-            dbDataSet.Rows.RemoveAt(0)
+            ' Drops the first two data rows under the sheet header, or as many as there are.
+            If dbDataSet.Rows.Count > 0 Then dbDataSet.Rows.RemoveAt(0)
+            If dbDataSet.Rows.Count > 0 Then dbDataSet.Rows.RemoveAt(0)
         End If
     End Sub
 
@@ -170,7 +169,7 @@ Public Class SelectItems
         Next
         For j = 0 To Me.DataGridView1.RowCount - 1
             If ComboBox1.Text = "Search Item" Then
-                str = LCase(DataGridView1(3, j).Value)
+                str = LCase(DataGridView1(3, j).Value.ToString)
             ElseIf ComboBox1.Text = "Search Barcode" Then
                 str = LCase(DataGridView1(2, j).Value.ToString)
             End If

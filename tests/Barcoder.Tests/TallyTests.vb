@@ -78,6 +78,29 @@ Public Class TallyTests
     End Sub
 
     <Fact>
+    Public Sub ALoadThatFailsLeavesNoOpenConnectionForRefresh()
+        Dim dsn = CopyOfTally()
+        IO.File.Move(IO.Path.Combine(dsn, "StockItem.tsv"), IO.Path.Combine(dsn, "StockItem.old"))
+        Dim generator = Shown(Forms.LabelGenerator)
+        Assert.Equal(0, generator.DataGridView1.RowCount)
+        IO.File.Move(IO.Path.Combine(dsn, "StockItem.old"), IO.Path.Combine(dsn, "StockItem.tsv"))
+        generator.btnRefresh.PerformClick()
+        Assert.Equal(5, generator.DataGridView1.RowCount)
+    End Sub
+
+    ''' <summary>
+    ''' A copy of the stand-in's company in a temporary DSN folder, which Tally then answers from.
+    ''' </summary>
+    Private Shared Function CopyOfTally() As String
+        Dim dsn = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "barcoder-tally-copy", "TallyODBC_9000"))
+        For Each file In IO.Directory.GetFiles(IO.Path.Combine(Tally, "TallyODBC_9000"))
+            IO.File.Copy(file, IO.Path.Combine(dsn.FullName, IO.Path.GetFileName(file)), True)
+        Next
+        Environment.SetEnvironmentVariable("TALLY_DSN_DIR", dsn.Parent.FullName)
+        Return dsn.FullName
+    End Function
+
+    <Fact>
     Public Sub SelectAllTogglesEveryTickAndAClickFlipsOne()
         Dim generator = Shown(Forms.LabelGenerator)
         generator.btnToggle.PerformClick()
@@ -126,5 +149,17 @@ Public Class TallyTests
         Click(generator.DataGridView1, 0, 0)
         Assert.Equal({"True", "True"}, Column(generator.DataGridView1, 0))
         Assert.True(generator.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SearchPassesOverAnItemWithNoName()
+        Dim dsn = CopyOfTally()
+        IO.File.AppendAllText(IO.Path.Combine(dsn, "StockItem.tsv"), vbTab & "Hand Tools" & vbTab & "Steel" & vbTab & "8901001000099" & vbLf)
+        Shown(Forms.LabelGenerator).radiobtnAddManual.PerformClick()
+        Dim picker = Shown(Forms.SelectItems)
+        picker.TextBox1.Text = "chisel"
+        Assert.Empty(picker.DataGridView1.SelectedRows)
+        picker.TextBox1.Text = "wood"
+        Assert.Equal(4, picker.DataGridView1.CurrentRow.Index)
     End Sub
 End Class
