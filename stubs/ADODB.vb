@@ -2,7 +2,8 @@
 ' under the path that the environment variable TALLY_DSN_DIR names (stubs/tally); each Tally
 ' collection in it is a tab-separated file, its first line naming the fields. Recordset.Open reads
 ' the queries that Barcoder sends: Select <fields> From <collection>, with an optional
-' where <field> = '<text>' or where <field> contains '<text>'; text that is not quoted is a syntax error.
+' where <field> = '<text>' or where <field> contains '<text>'; text that is not quoted is a syntax
+' error.
 Imports System.Runtime.InteropServices
 Imports System.Text.RegularExpressions
 
