@@ -149,7 +149,7 @@ Public Class LabelGenerator
         SetColSettings(DataGridView1)
         DisableGridSort(DataGridView1)
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToggle.Click
+    Private Sub btnToggle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToggle.Click
         If DataGridView1.Rows.Count = 0 Then Exit Sub
         For j = 0 To DataGridView1.Rows.Count - 1
             ' The button text reflects the current state: "Un-Select All" means the rows are
@@ -167,7 +167,7 @@ Public Class LabelGenerator
         End If
         DataGridView1.Refresh()
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         DataGridView1.Refresh()
         Dim ctr As Integer = 0
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
@@ -192,7 +192,7 @@ Public Class LabelGenerator
             CrystalReportData()
         End If
     End Sub
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radiobtnAddGroup.CheckedChanged
+    Private Sub radiobtnAddGroup_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radiobtnAddGroup.CheckedChanged
         If radiobtnAddGroup.Checked = True Then
             cmbGroup.Enabled = True
             cmbCategory.Enabled = False
@@ -205,7 +205,7 @@ Public Class LabelGenerator
             End If
         End If
     End Sub
-    Private Sub ComboBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGroup.Click
+    Private Sub cmbGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGroup.Click
         cmbGroup.DroppedDown = True
     End Sub
 
@@ -264,7 +264,7 @@ Public Class LabelGenerator
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         fHelp.Show()
     End Sub
 

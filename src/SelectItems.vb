@@ -11,7 +11,7 @@ Public Class SelectItems
 
     Private Sub SelectItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer sets "Search Item " with a trailing space. It is reset here to the exact
-        ' text compared in AddFilterData and TextBox1_TextChanged1.
+        ' text compared in AddFilterData and TextBox1_TextChanged.
         Me.ComboBox1.Text = "Search Item"
         Dim chkbox As New DataGridViewCheckBoxColumn()
         ' The check column is added before any data is bound, so it stays at index 0 and the bound
@@ -159,7 +159,7 @@ Public Class SelectItems
         Me.Close()
     End Sub
 
-    Private Sub TextBox1_TextChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim found As Boolean = False
         Dim j As Integer = 0
         Dim str As String = ""

@@ -41,7 +41,7 @@ Public Class Validation
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetry.Click
+    Private Sub btnRetry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetry.Click
         btnProceed.Enabled = False
         btnTryExcel.Visible = False
         RichTextBox1.Text = ""
@@ -176,7 +176,7 @@ Public Class Validation
         Return 0
     End Function
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
@@ -220,7 +220,7 @@ Public Class Validation
         End Try
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTryExcel.Click
+    Private Sub btnTryExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTryExcel.Click
         ' Config opens on its second tab, index 1.
         Me.Close() : Config.Show() : Config.TabControl1.SelectedTab = (Config.TabControl1.TabPages.Item(1))
     End Sub
