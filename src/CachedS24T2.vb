@@ -47,25 +47,19 @@ Public Class CachedS24T2
     ''' Returns a new S24T2 on every call.
     ''' </summary>
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rpt As S24T2
-        rpt = New S24T2
+        Dim rpt As New S24T2
         ' Shares this component's Site with the report; it is Nothing if the component was never
         ' sited.
-        CType(rpt, CrystalDecisions.CrystalReports.Engine.ReportDocument).Site = Me.Site
+        rpt.Site = Me.Site
         Return rpt
     End Function
-
-	    	#Region "ICachedReport Members"
 
 		''' <summary>
 		''' Returning Nothing lets the report engine build its default cache key.
 		''' </summary>
 		Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-			Dim key As String = Nothing
-			Return key
+			Return Nothing
 		End Function
-
-		#End Region
 
 	#End Region
 

@@ -147,8 +147,7 @@ Public Class CachedLabelS16
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(request as RequestContext) as String Implements ICachedReport.GetCustomizedCacheKey
 	
-		Dim key as String = Nothing
-		Return key
+		Return Nothing
     
 	End Function
 	
