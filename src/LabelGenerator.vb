@@ -281,7 +281,7 @@ Public Class LabelGenerator
             Dim cn As New OleDb.OleDbConnection(connetionstring)
             da = New OleDb.OleDbDataAdapter
             ' The workbook must have a sheet named Sheet1.
-            da.SelectCommand = New OleDb.OleDbCommand("SELECT * From [Sheet1" & "$]", cn)
+            da.SelectCommand = New OleDb.OleDbCommand("SELECT * From [Sheet1$]", cn)
 
             dt = New DataTable
             da.Fill(dt)
